@@ -1,0 +1,4 @@
+<System.Serializable> Partial Public Class geomTransf
+
+
+End Class

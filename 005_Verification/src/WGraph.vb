@@ -1,0 +1,3 @@
+' Form whose designer part supplies the ZedGraph control zgc for plotting series.
+Public Class wGraph
+End Class

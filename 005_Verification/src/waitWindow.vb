@@ -1,0 +1,3 @@
+' Form whose designer part supplies the msg text box for a waiting message.
+Public Class waitWindow
+End Class
