@@ -21,6 +21,21 @@ Public Module comboCode
         ''' </summary>
         Private keyColumns As List(Of String)
 
+        Public Sub New(keyColumns As IEnumerable(Of String))
+            Me.keyColumns = New List(Of String)(keyColumns)
+        End Sub
+
+        Public Overloads Function Equals(x As DataRow, y As DataRow) As Boolean Implements IEqualityComparer(Of DataRow).Equals
+            Return keyColumns.All(Function(k) Object.Equals(x(k), y(k)))
+        End Function
+
+        Public Overloads Function GetHashCode(obj As DataRow) As Integer Implements IEqualityComparer(Of DataRow).GetHashCode
+            Dim h As Integer = 17
+            For Each k In keyColumns
+                h = (h << 5) Xor obj(k).GetHashCode()
+            Next
+            Return h
+        End Function
     End Class
 
 End Module

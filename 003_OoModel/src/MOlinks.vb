@@ -122,4 +122,9 @@ Partial Public Class Matrixx
     Private rowStart As Integer
     Private columnStart As Integer
 
+    Public Function Clone() As Object Implements ICloneable.Clone
+        Dim m As Matrixx = CType(MemberwiseClone(), Matrixx)
+        If val IsNot Nothing Then m.val = CType(val.Clone(), Double(,))
+        Return m
+    End Function
 End Class

@@ -53,6 +53,13 @@ Public Module fileOps
         Public X As Double
         Public Y As Double
         Public num As String
+
+        ''' <summary>Orders points by X, then Y.</summary>
+        Public Function CompareTo(other As PointDbl) As Integer Implements IComparable(Of PointDbl).CompareTo
+            Dim c As Integer = X.CompareTo(other.X)
+            If c = 0 Then c = Y.CompareTo(other.Y)
+            Return c
+        End Function
     End Class
 
     Public Class ResultVars

@@ -33,4 +33,21 @@ Partial Public Class nodo
     Public nonStr As Boolean
     Public isJoint As Boolean
     Public lcs() As cosDir 'nonlin link Ls
+
+    Public Sub New()
+    End Sub
+
+    Public Sub New(x As Double, y As Double, z As Double)
+        Me.X = x
+        Me.Y = y
+        Me.Z = z
+    End Sub
+
+    ''' <summary>Orders nodes by X, then Y, then Z.</summary>
+    Public Function CompareTo(other As nodo) As Integer Implements IComparable(Of nodo).CompareTo
+        Dim c As Integer = X.CompareTo(other.X)
+        If c = 0 Then c = Y.CompareTo(other.Y)
+        If c = 0 Then c = Z.CompareTo(other.Z)
+        Return c
+    End Function
 End Class

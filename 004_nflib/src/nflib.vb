@@ -127,6 +127,9 @@ Public Class RSAResult
 
 #Region "Constructor"
 
+    Public Sub New(bt() As Byte)
+        _bt = bt
+    End Sub
 
 #End Region
 
@@ -158,6 +161,49 @@ Public Class Windows1252Encoding
     ''' </summary>
     Private Shared ReadOnly _extendedCharacters() As Char = {ChrW(&H20AC), ChrW(&H0081), ChrW(&H201A), ChrW(&H0192), ChrW(&H201E), ChrW(&H2026), ChrW(&H2020), ChrW(&H2021), ChrW(&H02C6), ChrW(&H2030), ChrW(&H0160), ChrW(&H2039), ChrW(&H0152), ChrW(&H008D), ChrW(&H017D), ChrW(&H008F), ChrW(&H0090), ChrW(&H2018), ChrW(&H2019), ChrW(&H201C), ChrW(&H201D), ChrW(&H2022), ChrW(&H2013), ChrW(&H2014), ChrW(&H02DC), ChrW(&H2122), ChrW(&H0161), ChrW(&H203A), ChrW(&H0153), ChrW(&H009D), ChrW(&H017E), ChrW(&H0178)}
 
+    Public Overrides Function GetByteCount(chars() As Char, index As Integer, count As Integer) As Integer
+        Return count
+    End Function
+
+    ''' <summary>
+    ''' Bytes 0x80-0x9F come from the table, every other char up to 0xFF is its own byte, and a
+    ''' char with no byte is written as "?".
+    ''' </summary>
+    Public Overrides Function GetBytes(chars() As Char, charIndex As Integer, charCount As Integer, bytes() As Byte, byteIndex As Integer) As Integer
+        For i As Integer = 0 To charCount - 1
+            Dim c As Char = chars(charIndex + i)
+            Dim code As Integer = AscW(c)
+            Dim pos As Integer = Array.IndexOf(_extendedCharacters, c)
+            If pos >= 0 Then
+                bytes(byteIndex + i) = CByte(&H80 + pos)
+            ElseIf code < &H80 OrElse (code >= &HA0 AndAlso code <= &HFF) Then
+                bytes(byteIndex + i) = CByte(code)
+            Else
+                bytes(byteIndex + i) = AscW("?"c)
+            End If
+        Next
+        Return charCount
+    End Function
+
+    Public Overrides Function GetCharCount(bytes() As Byte, index As Integer, count As Integer) As Integer
+        Return count
+    End Function
+
+    Public Overrides Function GetChars(bytes() As Byte, byteIndex As Integer, byteCount As Integer, chars() As Char, charIndex As Integer) As Integer
+        For i As Integer = 0 To byteCount - 1
+            Dim b As Byte = bytes(byteIndex + i)
+            chars(charIndex + i) = If(b >= &H80 AndAlso b <= &H9F, _extendedCharacters(b - &H80), ChrW(b))
+        Next
+        Return byteCount
+    End Function
+
+    Public Overrides Function GetMaxByteCount(charCount As Integer) As Integer
+        Return charCount
+    End Function
+
+    Public Overrides Function GetMaxCharCount(byteCount As Integer) As Integer
+        Return byteCount
+    End Function
 
 End Class
 <Serializable()> Public Class dxfOpts

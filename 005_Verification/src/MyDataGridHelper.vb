@@ -18,6 +18,23 @@ Partial Public Class MyDataGridHelper
         Private sortDirection As SortOrder
         Private grid As DataGridView
         Private valueType As TypeCode
+
+        ''' <summary>
+        ''' Compares the two rows' cells in sortColumn, as numbers where valueType is numeric and
+        ''' as text otherwise, reversed for a descending sort.
+        ''' </summary>
+        Public Function Compare(x As Object, y As Object) As Integer Implements IComparer.Compare
+            Dim a As Object = CType(x, DataGridViewRow).Cells(sortColumn).Value
+            Dim b As Object = CType(y, DataGridViewRow).Cells(sortColumn).Value
+            Dim result As Integer
+            If valueType >= TypeCode.SByte AndAlso valueType <= TypeCode.Decimal Then
+                result = Convert.ToDouble(a).CompareTo(Convert.ToDouble(b))
+            Else
+                result = String.Compare(Convert.ToString(a), Convert.ToString(b))
+            End If
+            If sortDirection = SortOrder.Descending Then result = -result
+            Return result
+        End Function
     End Class
 
 End Class

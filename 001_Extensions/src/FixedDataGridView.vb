@@ -1,0 +1,4 @@
+' DataGridView used for the App's result and bar grids.
+Public Class FixedDataGridView
+    Inherits DataGridView
+End Class
