@@ -1,0 +1,4 @@
+' Stand-in for BriefFiniteElementNet's Model (the library is not served by the package registry).
+' The App only declares fields of this type and calls no member, so it has none.
+Public Class Model
+End Class
