@@ -985,6 +985,7 @@ Partial Class StructureDesignForm
         Me.LangSplitButton.Text = "LangSplitButton"
         Me.LangPickerMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ItaItem, Me.EngItem, Me.EspItem, Me.FraItem})
         Me.LangPickerMenu.Name = "LangPickerMenu"
+        Me.LangSplitButton.ContextMenuStrip = Me.LangPickerMenu
         Me.ItaItem.Name = "ItaItem"
         Me.ItaItem.Text = "ItaItem"
         Me.EngItem.Name = "EngItem"
