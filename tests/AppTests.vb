@@ -8,19 +8,19 @@ Public Class AppTests
             Dim declared = GetType(StructureDesignForm).GetProperties(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.DeclaredOnly).
                 Where(Function(p) GetType(Control).IsAssignableFrom(p.PropertyType) AndAlso p.GetIndexParameters().Length = 0).ToList()
             Assert.That(declared.Count, [Is].GreaterThan(100))
-            Dim controls = declared.Select(Function(p) CType(p.GetValue(f), Control)).ToList()
-            For Each p In declared
-                Dim c = CType(p.GetValue(f), Control)
-                Assert.That(c, [Is].Not.Null, p.Name)
+            Dim controls = declared.ToDictionary(Function(p) p.Name, Function(p) CType(p.GetValue(f), Control))
+            For Each pair In controls
+                Dim c = pair.Value
+                Assert.That(c, [Is].Not.Null, pair.Key)
                 If TypeOf c Is ContextMenuStrip Then
-                    Assert.That(controls.Any(Function(o) o.ContextMenuStrip Is c), p.Name)
+                    Assert.That(controls.Values.Any(Function(o) o.ContextMenuStrip Is c), pair.Key)
                     Continue For
                 End If
                 Dim top = c
                 While top.Parent IsNot Nothing
                     top = top.Parent
                 End While
-                Assert.That(top, [Is].SameAs(f), p.Name)
+                Assert.That(top, [Is].SameAs(f), pair.Key)
             Next
             Dim named = Function(name As String) f.Controls.Find(name, True).Single()
             Assert.That(CType(named("LatTabs"), TabControl).TabPages.Cast(Of TabPage)().Select(Function(t) t.Name),

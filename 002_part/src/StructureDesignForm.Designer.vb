@@ -618,7 +618,6 @@ Partial Class StructureDesignForm
         Me.IrrigTab.Name = "IrrigTab"
         Me.IrrigTab.Text = "IrrigTab"
         Me.IrrigTab.AutoScroll = True
-        Me.IrrigTab.AutoScroll = True
         Me.ApplyGeomButton.Name = "ApplyGeomButton"
         Me.ApplyGeomButton.Text = "ApplyGeomButton"
         Me.Label14.Name = "Label14"
