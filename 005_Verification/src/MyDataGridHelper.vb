@@ -21,14 +21,14 @@ Partial Public Class MyDataGridHelper
 
         ''' <summary>
         ''' Compares the two rows' cells in sortColumn, as numbers where valueType is numeric and
-        ''' as text otherwise, reversed for a descending sort.
+        ''' as text otherwise, reversed for a descending sort. An empty numeric cell (DBNull) counts as 0.
         ''' </summary>
         Public Function Compare(x As Object, y As Object) As Integer Implements IComparer.Compare
             Dim a As Object = CType(x, DataGridViewRow).Cells(sortColumn).Value
             Dim b As Object = CType(y, DataGridViewRow).Cells(sortColumn).Value
             Dim result As Integer
             If valueType >= TypeCode.SByte AndAlso valueType <= TypeCode.Decimal Then
-                result = Convert.ToDouble(a).CompareTo(Convert.ToDouble(b))
+                result = Convert.ToDouble(If(IsDBNull(a), Nothing, a)).CompareTo(Convert.ToDouble(If(IsDBNull(b), Nothing, b)))
             Else
                 result = String.Compare(Convert.ToString(a), Convert.ToString(b))
             End If
