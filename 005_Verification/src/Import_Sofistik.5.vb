@@ -387,8 +387,8 @@ Partial Public Module Import_Sofistik
     End Structure
     ''' <summary>
     ''' The first 44 bytes hold: two Integers, jyv as 3 Integers at offset 8, jyw at 20, jyx as 3
-    ''' Integers at 24, and Singles at 36 and 40. jza then holds four tr elements inline, so the
-    ''' full size is 44 bytes plus four copies of the tr layout and any padding its alignment
+    ''' Integers at 24, and Singles at 36 and 40. jza then holds four sBIEg elements inline, so the
+    ''' full size is 44 bytes plus four copies of the sBIEg layout and any padding its alignment
     ''' requires.
     ''' </summary>
     Private Structure ts
@@ -399,7 +399,7 @@ Partial Public Module Import_Sofistik
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=3)> Public jyx() As Integer
         Public jyy As Single
         Public jyz As Single
-        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=4)> Public jza() As tr
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=4)> Public jza() As sBIEg
     End Structure
     ''' <summary>
     ''' 24 bytes: one Integer followed by five Singles at offsets 4 to 20.
@@ -960,12 +960,12 @@ Partial Public Module Import_Sofistik
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=17)> Public mmw() As Integer
     End Structure
     ''' <summary>
-    ''' An Integer followed by kyj, 256 wz elements inline. Its size is 4 bytes plus 256 copies of
-    ''' the wz layout and any padding wz's alignment adds.
+    ''' An Integer followed by kyj, 256 sORT elements inline. Its size is 4 bytes plus 256 copies of
+    ''' the sORT layout and any padding sORT's alignment adds.
     ''' </summary>
     Private Structure xa
         Public kyi As Integer
-        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=256)> Public kyj() As wz
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=256)> Public kyj() As sORT
     End Structure
     ''' <summary>
     ''' The only record here that declares Doubles. Four Integers fill 16 bytes, so icc starts on an

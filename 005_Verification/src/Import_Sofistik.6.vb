@@ -4,7 +4,7 @@
 ' bytes, Double is 8) and the SizeConst of every ByValArray. Visual Basic structures default to
 ' sequential layout, so the order of the Dim lines is the byte order, and inserting, removing or
 ' retyping one field shifts every offset after it. Some records embed others inline: aij holds 15
-' aii entries, while kz, vi and tv hold arrays of ky, vh and tu. As Private members of a Partial
+' aii entries, while kz, vi and tv hold arrays of ky, sKNTH and tu. As Private members of a Partial
 ' Module, these structures can be reached from any part of Import_Sofistik and from nowhere else.
 Imports System.Runtime.InteropServices
 
@@ -787,7 +787,7 @@ Partial Public Module Import_Sofistik
         Dim kpe As Integer
         '11	Xd	1I-¼33F
         '12	kwd	9D 'Que
-        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=9)> Dim kpf() As vh
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=9)> Dim kpf() As sKNTH
 
         '13	be2	33I
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=33)> Dim kpg() As Integer

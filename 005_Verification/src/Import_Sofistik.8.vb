@@ -70,7 +70,7 @@ Partial Public Module Import_Sofistik
     ''' lower address.
     ''' </summary>
     <StructLayout(LayoutKind.Sequential)>
-    Private Structure aha                       'sofistik struct sZOR_FELD a
+    Private Structure sZOR_FELD                       'sofistik struct sZOR_FELD a
         '  sofistik struct sZOR_FELD a
         Public pgg As Integer   'long pknfl
         Public pgh As Integer   'long pklfl
@@ -115,7 +115,7 @@ Partial Public Module Import_Sofistik
     ''' The marshaler copies all 255 entries on every read whatever the leading Integer holds,
     ''' because nothing in the layout ties the array length to it.
     ''' </summary>
-    Private Structure aba
+    Private Structure sTYP_BST
         Public mgt As Integer
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=255)>
         Public mgu() As Integer
@@ -128,7 +128,7 @@ Partial Public Module Import_Sofistik
     ''' in several records below, and its offset is four times the number of 4-byte fields before
     ''' it, here 3 × 4 = 12.
     ''' </summary>
-    Private Structure qn
+    Private Structure sAUFLAGER
         Public izd As Integer
         Public ize As Integer
         Public izf As Integer
@@ -143,7 +143,7 @@ Partial Public Module Import_Sofistik
     ''' 47 slots of 4 bytes, 188 bytes in all. The 30-element block starts at offset 8 + 12 + 40 + 8
     ''' = 68.
     ''' </summary>
-    Private Structure aer
+    Private Structure sGESCHOSS
         Public odq As Integer
         Public odr As Integer
         Public ods As Single
@@ -163,7 +163,7 @@ Partial Public Module Import_Sofistik
     ''' Six Integers and then the 17-Integer block make 23 slots or 92 bytes, and the block begins
     ''' at offset 24.
     ''' </summary>
-    Private Structure mz
+    Private Structure sKNOTEN_TRAGWERK
         Public hux As Integer
         Public huy As Integer
         Public huz As Integer
@@ -181,7 +181,7 @@ Partial Public Module Import_Sofistik
     ''' The seven fields after the first three Integers are declared Single, so each takes 4 bytes.
     ''' The Integer after them therefore sits at offset 12 + 28 = 40, and the array starts at 44.
     ''' </summary>
-    Private Structure vl
+    Private Structure sKNOTEN
         Public kpr As Integer
         Public kps As Integer
         Public kpt As Integer   'long  pkfela
@@ -203,7 +203,7 @@ Partial Public Module Import_Sofistik
     ''' This record is 16 bytes: one Integer, one Single, and a two-Single array read as consecutive
     ''' values at offsets 8 and 12.
     ''' </summary>
-    Private Structure ve
+    Private Structure sKNOT_INF
         Public kny As Integer
         Public knz As Single
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=2)>
@@ -217,7 +217,7 @@ Partial Public Module Import_Sofistik
     ''' at offset 16. The leading Integers do not shrink the record, so reading one record copies
     ''' all 1022 values.
     ''' </summary>
-    Private Structure sf
+    Private Structure sSPRING_REL
         Public jop As Integer   'pktyp
         Public joq As Integer   '//type: 1 3D, 2 plane x-y
         Public jor As Integer   'pknfl // number of stiffnesses (1,3,6 (2)) read
@@ -232,7 +232,7 @@ Partial Public Module Import_Sofistik
     ''' Integer, Single, Integer make 12 bytes, with the Single at offset 4 between the two
     ''' Integers. Swapping the field order would silently reinterpret the bits rather than fail.
     ''' </summary>
-    Private Structure vh
+    Private Structure sKNTH
         Public kot As Integer   'long  pknr
         Public kou As Single   'float  pkh
         Public kov As Integer   'long  pkpt
@@ -244,7 +244,7 @@ Partial Public Module Import_Sofistik
     ''' Four Integers, one Single, a three-Single array and five Singles make 13 slots, 52 bytes.
     ''' The array occupies offsets 20 to 31, and the next Single begins at 32.
     ''' </summary>
-    Private Structure ajp
+    Private Structure sKSPR
         Public qqj As Integer   'long  pkk
         Public qqk As Integer   'long  pkkk
         Public qql As Integer   'long  pkh1
@@ -266,7 +266,7 @@ Partial Public Module Import_Sofistik
     ''' scalar Singles: 14 slots or 56 bytes. The arrays sit at offsets 4, 24 and 44. In this record
     ''' a name note sits above the field it belongs to.
     ''' </summary>
-    Private Structure akg
+    Private Structure sFLAECHE
         Public qwo As Integer
         'float  pppp[3]; // points 1 to 3; 3 considered 2x
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=3)>
@@ -293,7 +293,7 @@ Partial Public Module Import_Sofistik
     ''' Two Integers and six Singles make 32 bytes. Every field is 4 bytes, so each offset is four
     ''' times the field's zero-based position, and the last Single is at 28.
     ''' </summary>
-    Private Structure acm
+    Private Structure sTYP_WND
         Public mul As Integer
         Public mum As Integer
         Public mun As Single
@@ -316,7 +316,7 @@ Partial Public Module Import_Sofistik
     ''' times its position; for example, the first Single after the second note is at 3×4 + 14×4 =
     ''' 68.
     ''' </summary>
-    Private Structure ud    'Sofistik struct sFELD_1D r
+    Private Structure sFELD_1D    'Sofistik struct sFELD_1D r
 
         '  sofistik struct sFELD_1D d
         Public kbs As Integer
@@ -365,7 +365,7 @@ Partial Public Module Import_Sofistik
     ''' <summary>
     ''' Three Integers and then three Singles make 24 bytes, with the Singles starting at offset 12.
     ''' </summary>
-    Private Structure ahi
+    Private Structure sLINIEN_LINK
         Public pkz As Integer   'pnlst1
         Public pla As Integer   'pnlst2
         Public plb As Integer   'pnlst3
@@ -392,7 +392,7 @@ Partial Public Module Import_Sofistik
     ''' <summary>
     ''' Two Integers make 8 bytes, the same size as the Integer-and-Single record further down.
     ''' </summary>
-    Private Structure wz
+    Private Structure sORT
         Public kyg As Integer
         Public kyh As Integer
     End Structure
@@ -409,7 +409,7 @@ Partial Public Module Import_Sofistik
     ''' from offset 48: arrays of 3 and 5, two scalars, and a nine-Single array starting at 48 + 12
     ''' + 20 + 8 = 88.
     ''' </summary>
-    Private Structure ahn
+    Private Structure sFELD_SCHALE
         Public pmk As Integer   'pknr
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=4)>
         Public pml() As Integer   'pnpun[4] // Punkten
@@ -520,7 +520,7 @@ Partial Public Module Import_Sofistik
     ''' Four Integers, one Single, a three-Single array and five Singles make 13 slots, 52 bytes.
     ''' The array occupies offsets 20 to 31, and the five trailing Singles run from 32 to 51.
     ''' </summary>
-    Private Structure ajn 'prot = 147
+    Private Structure sEIGE 'prot = 147
         Public qpd As Integer   'pkkno
         Public qpe As Integer   'pktr[0]
         Public qpf As Integer   'pktr[1]
@@ -556,7 +556,7 @@ Partial Public Module Import_Sofistik
     ''' scalar groups read the data the notes list as arrays. The first Single is at offset 28, the
     ''' three-Single array at 28 + 52 = 80, and the Integer array at 92.
     ''' </summary>
-    Private Structure yh
+    Private Structure sBETO
         Public ljy As Integer
         Public ljz As Integer
         Public lka As Integer
@@ -599,7 +599,7 @@ Partial Public Module Import_Sofistik
     ''' slots, 212 bytes. The scalar names jump from phh to phj, which changes nothing in the
     ''' layout. The two arrays start at offsets 20 + 36×4 = 164 and 188.
     ''' </summary>
-    Private Structure ahb
+    Private Structure sTXTN
         ' sofistik struct sTXTN f
         Public phb As Integer   'pknr
         Public phc As Integer   'pkut
@@ -660,7 +660,7 @@ Partial Public Module Import_Sofistik
     ''' Nine Integers, a seven-Integer array at offset 36 and two more Integers make 18 Integers, 72
     ''' bytes. The final two fields lie after the array, at offsets 64 and 68.
     ''' </summary>
-    Private Structure ll    'static sofistik struct sMATE r
+    Private Structure sMATE    'static sofistik struct sMATE r
         'Materialverknpfung
         Public hfn As Integer
         Public hfo As Integer
@@ -687,7 +687,7 @@ Partial Public Module Import_Sofistik
     ''' Four Integers, a 12-Single array at offset 16 and a four-Single array at offset 64 make 80
     ''' bytes in all.
     ''' </summary>
-    Private Structure yr ' NITM33 'drue = 155
+    Private Structure sDUEB ' NITM33 'drue = 155
         Public lmy As Integer
         Public lmz As Integer   'pkfela
         Public lna As Integer
@@ -707,7 +707,7 @@ Partial Public Module Import_Sofistik
     ''' <summary>
     ''' Four Singles and no Integer make 16 bytes, at offsets 0, 4, 8 and 12.
     ''' </summary>
-    Private Structure tr 'NITM38 'pmbiegel not found
+    Private Structure sBIEg 'NITM38 'pmbiegel not found
         Public jyp As Single    'pmbie
         Public jyq As Single    'pmmz
         Public jyr As Single    'pm_dia
@@ -723,7 +723,7 @@ Partial Public Module Import_Sofistik
     ''' <summary>
     ''' One Integer, three Singles and a six-Single array starting at offset 16 make 40 bytes.
     ''' </summary>
-    Private Structure afl
+    Private Structure sRIPS
         Public ouy As Integer   'pkmat
         Public ouz As Single    'pky0
         Public ova As Single    'pkz0
@@ -842,7 +842,7 @@ Partial Public Module Import_Sofistik
     ''' marshaler copies the whole array on every read, however many entries a record uses, so the
     ''' native memory it reads from must span all 40008 bytes.
     ''' </summary>
-    Private Structure sm
+    Private Structure sSTELL
         Public jqy As Integer   'pknr
         Public jqz As Integer   'pktlcd TLF-Schalter
         Public jra As Integer   'pknpos Anzahl Positionen       
@@ -886,7 +886,7 @@ Partial Public Module Import_Sofistik
     ''' 92 make 53 slots, 212 bytes. The record aem in the group 90 region has the same types in the
     ''' same order, so one buffer layout fits both.
     ''' </summary>
-    Private Structure aeo
+    Private Structure sLASTELEMENTE
         Public ocs As Integer   'pknr
         Public oct As Integer   'pktyp
         Public ocu As Single   'pcval
@@ -927,7 +927,7 @@ Partial Public Module Import_Sofistik
     ''' Singles follow: a three-element array at offset 32, a five-element array at 44, two scalars
     ''' at 64 and 68, and a nine-element array at 72, for 108 bytes in all.
     ''' </summary>
-    Private Structure abg
+    Private Structure sVERB
         Public mif As Integer   'Schwerpunktslinie
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=4)>
         Public mig() As Integer 'Parameter // Knoten[4] 
@@ -949,7 +949,7 @@ Partial Public Module Import_Sofistik
     ''' <summary>
     ''' One Integer and five Singles make 24 bytes.
     ''' </summary>
-    Private Structure aip    'Im SOFISTIK 2021 auch in SOP nicht mehr vorhanden
+    Private Structure sBEWEH    'Im SOFISTIK 2021 auch in SOP nicht mehr vorhanden
         Public pzc As Integer   'pkodp
         Public pzd As Single    'pkbb
         Public pze As Single    'pkdb
@@ -964,7 +964,7 @@ Partial Public Module Import_Sofistik
     ''' <summary>
     ''' One Integer and nine Singles make 40 bytes, with the Singles occupying offsets 4 through 39.
     ''' </summary>
-    Private Structure ahy
+    Private Structure sNICHTLINEARSTAB
         Public pqg As Integer  'pknr
         Public pqh As Single  'pkbb
         Public pqi As Single  'pkdb
@@ -987,7 +987,7 @@ Partial Public Module Import_Sofistik
     ''' Four Integers and then twelve Singles make 64 bytes; the first Single is at offset 16 and
     ''' the last at 60.
     ''' </summary>
-    Private Structure zp    'Gurtbalken die auf Linien liegen Neu bei v2022
+    Private Structure sGBIT    'Gurtbalken die auf Linien liegen Neu bei v2022
         Public luo As Integer   'pknr
         Public lup As Integer   'pkmood
         Public luq As Integer   'pknd1
@@ -1047,7 +1047,7 @@ Partial Public Module Import_Sofistik
     ''' 20 if la needs at most 4-byte alignment, or at 24 if it needs 8. The total size is that
     ''' start plus 256 times the size of la.
     ''' </summary>
-    Private Structure lb    'Vektoren
+    Private Structure sVECT    'Vektoren
         Public hdx As Integer
         Public hdy As Integer
         Public hdz As Integer
@@ -1062,7 +1062,7 @@ Partial Public Module Import_Sofistik
     ''' <summary>
     ''' One Integer and six Singles make 28 bytes, with the Singles from offset 4 to 27.
     ''' </summary>
-    Private Structure akf
+    Private Structure sLINELOADS_DATA
         Public qwh As Integer   'pknr
         Public qwi As Single   'pkaxy 
         Public qwj As Single   'pkpx1 // Last 1
@@ -1080,7 +1080,7 @@ Partial Public Module Import_Sofistik
     ''' 144, ending at 192 bytes, 48 slots. The name notes in this record sit below the field they
     ''' describe.
     ''' </summary>
-    Private Structure aia
+    Private Structure sFLAECHENLASTEN
         Public pra As Integer
         'pnfx ;  //Last-No.
         Public prb As Single
@@ -1605,7 +1605,7 @@ Partial Public Module Import_Sofistik
 #Region "SOF90, group 00, types 131"
 
     ''' <summary>
-    ''' This record has the same field types, array lengths and order as aeo, so both occupy 212
+    ''' This record has the same field types, array lengths and order as sLASTELEMENTE, so both occupy 212
     ''' bytes, with arrays at offsets 12 and 92, and a buffer of one kind reads correctly as the
     ''' other. The name note below each field belongs to the field above it.
     ''' </summary>
@@ -1870,7 +1870,7 @@ Partial Public Module Import_Sofistik
     ''' <summary>
     ''' Four Integers and a three-Single array at offset 16 make 28 bytes.
     ''' </summary>
-    Private Structure wu    'sForair Federn v2022, FEDER
+    Private Structure sFEDER    'sForair Federn v2022, FEDER
         Public kxn As Integer   'pknr      'interne nummer des Punktes
         Public kxo As Integer   'pkpt      'Belegung
         Public kxp As Integer   'pkntr     'Nummer der Propertie

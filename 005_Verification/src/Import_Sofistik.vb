@@ -1151,32 +1151,32 @@ Partial Public Module Import_Sofistik
     ''' and a missing file or export raises DllNotFoundException or EntryPointNotFoundException
     ''' then.
     ''' </summary>
-    Private Declare Function gzg Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_init" (ByRef p0 As String, p1 As Integer) As Integer
+    Private Declare Function sof_cdb_init Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_init" (ByRef p0 As String, p1 As Integer) As Integer
     ''' <summary>
     ''' Takes an Integer by value and returns an Integer. The return value is the only result the
     ''' caller receives.
     ''' </summary>
-    Private Declare Function gzh Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_status" (p0 As Integer) As Integer
+    Private Declare Function sof_cdb_status Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_status" (p0 As Integer) As Integer
     ''' <summary>
     ''' Same by-value Integer in, Integer out shape as the binding above. Nothing is passed by
     ''' reference, so no argument is changed by the call.
     ''' </summary>
-    Private Declare Function gzi Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_close" (p0 As Integer) As Integer
-    Private Declare Function gzj Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_flush" (p0 As Integer) As Integer
+    Private Declare Function sof_cdb_close Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_close" (p0 As Integer) As Integer
+    Private Declare Function sof_cdb_flush Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_flush" (p0 As Integer) As Integer
     ''' <summary>
     ''' This is one of several bindings to the single export VB_sof_cdb_get, and the bindings differ
     ''' only in the structure type of p3. Callers can therefore read into a typed layout without
     ''' pointer handling. p3 and p4 are ByRef, so the native routine can fill the structure and
     ''' change the Integer, and both are copied back after the call returns.
     ''' </summary>
-    Private Declare Function gzk Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_get" (p0 As Integer, p1 As Integer, p2 As Integer, ByRef p3 As Import_Sofistik.wu, ByRef p4 As Integer, p5 As Integer) As Integer
-    Private Declare Function gzl Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_get" (p0 As Integer, p1 As Integer, p2 As Integer, ByRef p3 As Import_Sofistik.lt, ByRef p4 As Integer, p5 As Integer) As Integer
-    Private Declare Function gzm Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_get" (p0 As Integer, p1 As Integer, p2 As Integer, ByRef p3 As Import_Sofistik.qg, ByRef p4 As Integer, p5 As Integer) As Integer
-    Private Declare Function gzn Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_get" (p0 As Integer, p1 As Integer, p2 As Integer, ByRef p3 As Import_Sofistik.ql, ByRef p4 As Integer, p5 As Integer) As Integer
-    Private Declare Function gzo Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_get" (p0 As Integer, p1 As Integer, p2 As Integer, ByRef p3 As Import_Sofistik.aca, ByRef p4 As Integer, p5 As Integer) As Integer
-    Private Declare Function gzp Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_get" (p0 As Integer, p1 As Integer, p2 As Integer, ByRef p3 As Import_Sofistik.ace, ByRef p4 As Integer, p5 As Integer) As Integer
-    Private Declare Function gzq Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_get" (p0 As Integer, p1 As Integer, p2 As Integer, ByRef p3 As Import_Sofistik.xu, ByRef p4 As Integer, p5 As Integer) As Integer
-    Private Declare Function gzr Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_get" (p0 As Integer, p1 As Integer, p2 As Integer, ByRef p3 As Import_Sofistik.acx, ByRef p4 As Integer, p5 As Integer) As Integer
+    Private Declare Function sof_cdb_get Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_get" (p0 As Integer, p1 As Integer, p2 As Integer, ByRef p3 As Import_Sofistik.sFEDER, ByRef p4 As Integer, p5 As Integer) As Integer
+    Private Declare Function sof_cdb_get Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_get" (p0 As Integer, p1 As Integer, p2 As Integer, ByRef p3 As Import_Sofistik.lt, ByRef p4 As Integer, p5 As Integer) As Integer
+    Private Declare Function sof_cdb_get Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_get" (p0 As Integer, p1 As Integer, p2 As Integer, ByRef p3 As Import_Sofistik.qg, ByRef p4 As Integer, p5 As Integer) As Integer
+    Private Declare Function sof_cdb_get Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_get" (p0 As Integer, p1 As Integer, p2 As Integer, ByRef p3 As Import_Sofistik.ql, ByRef p4 As Integer, p5 As Integer) As Integer
+    Private Declare Function sof_cdb_get Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_get" (p0 As Integer, p1 As Integer, p2 As Integer, ByRef p3 As Import_Sofistik.aca, ByRef p4 As Integer, p5 As Integer) As Integer
+    Private Declare Function sof_cdb_get Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_get" (p0 As Integer, p1 As Integer, p2 As Integer, ByRef p3 As Import_Sofistik.ace, ByRef p4 As Integer, p5 As Integer) As Integer
+    Private Declare Function sof_cdb_get Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_get" (p0 As Integer, p1 As Integer, p2 As Integer, ByRef p3 As Import_Sofistik.xu, ByRef p4 As Integer, p5 As Integer) As Integer
+    Private Declare Function sof_cdb_get Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_get" (p0 As Integer, p1 As Integer, p2 As Integer, ByRef p3 As Import_Sofistik.acx, ByRef p4 As Integer, p5 As Integer) As Integer
     ''' <summary>
     ''' Public, unlike every other binding here, so code outside this module can call it. Index goes
     ''' by value, while kwh and kwl are ByRef Integers the native side writes. As a Sub it has no
@@ -1187,10 +1187,10 @@ Partial Public Module Import_Sofistik
     ''' The remaining get bindings follow the same pattern. The binding enforces no size, so the
     ''' structure passed must match the layout the native routine writes for the requested entry.
     ''' </summary>
-    Private Declare Function gzs Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_get" (p0 As Integer, p1 As Integer, p2 As Integer, ByRef p3 As Import_Sofistik.td, ByRef p4 As Integer, p5 As Integer) As Integer
-    Private Declare Function gzt Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_get" (p0 As Integer, p1 As Integer, p2 As Integer, ByRef p3 As Import_Sofistik.ts, ByRef p4 As Integer, p5 As Integer) As Integer
-    Private Declare Function gzu Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_get" (p0 As Integer, p1 As Integer, p2 As Integer, ByRef p3 As Import_Sofistik.tv, ByRef p4 As Integer, p5 As Integer) As Integer
-    Private Declare Function gzv Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_get" (p0 As Integer, p1 As Integer, p2 As Integer, ByRef p3 As Import_Sofistik.ua, ByRef p4 As Integer, p5 As Integer) As Integer
-    Private Declare Function gzw Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_get" (p0 As Integer, p1 As Integer, p2 As Integer, ByRef p3 As Import_Sofistik.te, ByRef p4 As Integer, p5 As Integer) As Integer
+    Private Declare Function sof_cdb_get Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_get" (p0 As Integer, p1 As Integer, p2 As Integer, ByRef p3 As Import_Sofistik.td, ByRef p4 As Integer, p5 As Integer) As Integer
+    Private Declare Function sof_cdb_get Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_get" (p0 As Integer, p1 As Integer, p2 As Integer, ByRef p3 As Import_Sofistik.ts, ByRef p4 As Integer, p5 As Integer) As Integer
+    Private Declare Function sof_cdb_get Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_get" (p0 As Integer, p1 As Integer, p2 As Integer, ByRef p3 As Import_Sofistik.tv, ByRef p4 As Integer, p5 As Integer) As Integer
+    Private Declare Function sof_cdb_get Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_get" (p0 As Integer, p1 As Integer, p2 As Integer, ByRef p3 As Import_Sofistik.ua, ByRef p4 As Integer, p5 As Integer) As Integer
+    Private Declare Function sof_cdb_get Lib "sof_cdb_w-2022.dll" Alias "VB_sof_cdb_get" (p0 As Integer, p1 As Integer, p2 As Integer, ByRef p3 As Import_Sofistik.te, ByRef p4 As Integer, p5 As Integer) As Integer
 
 End Module
