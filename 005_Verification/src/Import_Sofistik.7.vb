@@ -61,7 +61,7 @@ Partial Public Module Import_Sofistik
 	End Structure
 
 	''' <summary>
-	''' Takes 32 bytes: an Integer, a Single, then two 3-Single arrays at offsets 8 and 20. nk
+	''' Takes 32 bytes: an Integer, a Single, then two 3-Single arrays at offsets 8 and 20. RAGR1
 	''' has an identical layout.
 	''' </summary>
 	Private Structure nj
@@ -92,7 +92,7 @@ Partial Public Module Import_Sofistik
 
 	''' <summary>
 	''' Takes 160 bytes: one Integer, then 39 Singles declared one by one. The n-th Single sits
-	''' at offset 4n, so the last one, omi, is at 156. aeu and afa share this shape.
+	''' at offset 4n, so the last one, omi, is at 156. SBaseSoilLayer and STEXT share this shape.
 	''' </summary>
 	Private Structure aey
 #Disable Warning IDE1006 ' Benennungsstile
@@ -246,9 +246,9 @@ Partial Public Module Import_Sofistik
 
 #Region "SBaseSoilSpring"
 	''' <summary>
-	''' Takes 116 bytes: two Integers, then 27 Singles. aee has the same shape.
+	''' Takes 116 bytes: two Integers, then 27 Singles. SLINT has the same shape.
 	''' </summary>
-	Private Structure aec
+	Private Structure SBaseSoilSpring
 #Disable Warning IDE1006 ' Benennungsstile
 		Dim nxf As Integer ' object class
 		Dim nxg As Integer
@@ -285,10 +285,10 @@ Partial Public Module Import_Sofistik
 
 #Region "SBaseSoilLayer"
 	''' <summary>
-	''' Takes 160 bytes: one Integer, then 39 Singles. This is the same layout as aey and afa,
+	''' Takes 160 bytes: one Integer, then 39 Singles. This is the same layout as aey and STEXT,
 	''' although the three are kept as separate types.
 	''' </summary>
-	Private Structure aeu
+	Private Structure SBaseSoilLayer
 #Disable Warning IDE1006 ' Benennungsstile
 		Dim oer As Integer ' object class
 		Dim oes As Single
@@ -338,7 +338,7 @@ Partial Public Module Import_Sofistik
 	''' <summary>
 	''' Takes 32 bytes: one Integer, then seven Singles. xg and agj share this layout.
 	''' </summary>
-	Private Structure afq
+	Private Structure SBaseSoilLoad
 #Disable Warning IDE1006 ' Benennungsstile
 		Dim ovz As Integer ' object class
 		Dim owa As Single
@@ -356,7 +356,7 @@ Partial Public Module Import_Sofistik
 	''' <summary>
 	''' Takes 12 bytes and consists of three Integers only.
 	''' </summary>
-	Private Structure lk
+	Private Structure RPNT1
 #Disable Warning IDE1006 ' Benennungsstile
 		Dim hfk As Integer ' class
 		Dim hfl As Integer ' category
@@ -371,7 +371,7 @@ Partial Public Module Import_Sofistik
 	''' Its layout is identical to nj: 32 bytes made of an Integer, a Single and two 3-Single
 	''' arrays.
 	''' </summary>
-	Private Structure nk
+	Private Structure RAGR1
 #Disable Warning IDE1006 ' Benennungsstile
 		Dim hwl As Integer
 		Dim hwm As Single
@@ -388,7 +388,7 @@ Partial Public Module Import_Sofistik
 	''' <summary>
 	''' Takes 16 bytes: two Integers, then two Singles.
 	''' </summary>
-	Private Structure na
+	Private Structure RROLL2
 #Disable Warning IDE1006 ' Benennungsstile
 		Dim hve As Integer
 		Dim hvf As Integer
@@ -404,7 +404,7 @@ Partial Public Module Import_Sofistik
 	''' Takes 140 bytes: three Integers and fourteen scalar Singles fill offsets 0 to 64, and
 	''' the 18-Single array starts at 68.
 	''' </summary>
-	Private Structure lw
+	Private Structure SPColBase
 #Disable Warning IDE1006 ' Benennungsstile
 		Dim hhp As Integer
 		Dim hhq As Integer
@@ -507,7 +507,7 @@ Partial Public Module Import_Sofistik
 	''' <summary>
 	''' Takes 52 bytes: three Integers, then ten Singles from offset 12.
 	''' </summary>
-	Private Structure mj
+	Private Structure CPTTEndPeak
 #Disable Warning IDE1006 ' Benennungsstile
 		Dim hqh As Integer
 		Dim hqi As Integer
@@ -554,7 +554,7 @@ Partial Public Module Import_Sofistik
 	End Structure
 
 	''' <summary>
-	''' Takes 32 bytes: two Integers, then six Singles. xq has an identical layout.
+	''' Takes 32 bytes: two Integers, then six Singles. STPOI has an identical layout.
 	''' </summary>
 	Private Structure xj
 #Disable Warning IDE1006 ' Benennungsstile
@@ -721,9 +721,9 @@ Partial Public Module Import_Sofistik
 
 #Region "STEXT"
 	''' <summary>
-	''' Takes 160 bytes: one Integer, then 39 Singles, the same shape as aey and aeu.
+	''' Takes 160 bytes: one Integer, then 39 Singles, the same shape as aey and SBaseSoilLayer.
 	''' </summary>
-	Private Structure afa
+	Private Structure STEXT
 #Disable Warning IDE1006 ' Benennungsstile
 		Dim onx As Integer
 		Dim ony As Single
@@ -774,7 +774,7 @@ Partial Public Module Import_Sofistik
 	''' <summary>
 	''' Takes 44 bytes: seven Integers, then four Singles from offset 28.
 	''' </summary>
-	Private Structure wq
+	Private Structure SLinePDirectLoad
 #Disable Warning IDE1006 ' Benennungsstile
 		Dim kwn As Integer
 		Dim kwo As Integer
@@ -832,7 +832,7 @@ Partial Public Module Import_Sofistik
 	''' Takes 136 bytes. Unlike most records here it starts with a Single rather than an
 	''' Integer, with 33 Integers following from offset 4.
 	''' </summary>
-	Private Structure abt
+	Private Structure RREINL1
 #Disable Warning IDE1006 ' Benennungsstile
 		Dim mmq As Single
 		<Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.ByValArray, sizeconst:=33)>
@@ -866,7 +866,7 @@ Partial Public Module Import_Sofistik
 	''' Takes exactly 1024 bytes, all Integer: three scalars plus 253 array elements make 256
 	''' values.
 	''' </summary>
-	Private Structure aan
+	Private Structure strrec
 #Disable Warning IDE1006 ' Benennungsstile
 		Dim mdn As Integer
 		Dim mdo As Integer
@@ -884,7 +884,7 @@ Partial Public Module Import_Sofistik
 	''' offsets 0 to 68, and arrays of 16 and 6 Singles start at 72 and 136. The 9999-Single
 	''' array starts at 160.
 	''' </summary>
-	Private Structure aak
+	Private Structure SOFileC
 #Disable Warning IDE1006 ' Benennungsstile
 		Dim mbx As Integer ' object class
 		Dim mby As Integer
@@ -923,7 +923,7 @@ Partial Public Module Import_Sofistik
 	''' <summary>
 	''' Takes 88 bytes: four Integers, a Single at 16, then 17 Integers from offset 20.
 	''' </summary>
-	Private Structure ako
+	Private Structure FEDGE2
 #Disable Warning IDE1006 ' Benennungsstile
 		Dim qzp As Integer
 		Dim qzq As Integer
@@ -941,7 +941,7 @@ Partial Public Module Import_Sofistik
 	''' <summary>
 	''' Its layout is identical to xj: 32 bytes made of two Integers and six Singles.
 	''' </summary>
-	Private Structure xq
+	Private Structure STPOI
 #Disable Warning IDE1006 ' Benennungsstile
 		Dim lbo As Integer
 		Dim lbp As Integer
@@ -960,7 +960,7 @@ Partial Public Module Import_Sofistik
 	''' <summary>
 	''' Takes 100 bytes and holds only Integers: eight scalars plus 17 array elements.
 	''' </summary>
-	Private Structure za
+	Private Structure STDL
 #Disable Warning IDE1006 ' Benennungsstile
 		Dim lpz As Integer ' Class
 		Dim lqa As Integer
@@ -979,7 +979,7 @@ Partial Public Module Import_Sofistik
 
 #Region "QUAD"
 	''' <summary>
-	''' Takes 88 bytes, like ako, but with a different order: six Integers, then sixteen Singles
+	''' Takes 88 bytes, like FEDGE2, but with a different order: six Integers, then sixteen Singles
 	''' from offset 24.
 	''' </summary>
 	Private Structure acl
@@ -1100,7 +1100,7 @@ Partial Public Module Import_Sofistik
 	End Structure
 
 	''' <summary>
-	''' Takes 32 bytes: one Integer, then seven Singles, like afq and agj.
+	''' Takes 32 bytes: one Integer, then seven Singles, like SBaseSoilLoad and agj.
 	''' </summary>
 	Private Structure xg
 #Disable Warning IDE1006 ' Benennungsstile
@@ -1145,7 +1145,7 @@ Partial Public Module Import_Sofistik
 	''' <summary>
 	''' Takes 60 bytes: two Integers, then thirteen Singles from offset 8.
 	''' </summary>
-	Private Structure adm
+	Private Structure SBITMINT_2
 #Disable Warning IDE1006 ' Benennungsstile
 		Dim nqy As Integer
 		Dim nqz As Integer
@@ -1302,7 +1302,7 @@ Partial Public Module Import_Sofistik
 	''' <summary>
 	''' Takes 76 bytes: six Integers, then thirteen Singles from offset 24.
 	''' </summary>
-	Private Structure aaa
+	Private Structure SFABE
 #Disable Warning IDE1006 ' Benennungsstile
 		Dim lyo As Integer
 		Dim lyp As Integer
@@ -1348,7 +1348,7 @@ Partial Public Module Import_Sofistik
 	End Structure
 
 	''' <summary>
-	''' Takes 32 bytes: one Integer, then seven Singles, the same as afq and xg.
+	''' Takes 32 bytes: one Integer, then seven Singles, the same as SBaseSoilLoad and xg.
 	''' </summary>
 	Private Structure agj
 #Disable Warning IDE1006 ' Benennungsstile
@@ -1394,9 +1394,9 @@ Partial Public Module Import_Sofistik
 
 #Region "SLINT"
 	''' <summary>
-	''' Takes 116 bytes: two Integers, then 27 Singles, the same shape as aec.
+	''' Takes 116 bytes: two Integers, then 27 Singles, the same shape as SBaseSoilSpring.
 	''' </summary>
-	Private Structure aee
+	Private Structure SLINT
 #Disable Warning IDE1006 ' Benennungsstile
 		Dim nzl As Integer
 		Dim nzm As Integer
@@ -1486,7 +1486,7 @@ Partial Public Module Import_Sofistik
 	''' Takes 140 bytes: three Integers, then nineteen Singles. The 10-Single array starts at 88
 	''' and three more Singles fill 128 to 136.
 	''' </summary>
-	Private Structure mf
+	Private Structure SHookDW
 #Disable Warning IDE1006 ' Benennungsstile
 		Dim hoj As Integer
 		Dim hok As Integer
@@ -1525,7 +1525,7 @@ Partial Public Module Import_Sofistik
 	''' Takes 284 bytes: one Integer and forty Singles come first. Two 7-Single arrays follow at
 	''' 164 and 192, then five Singles at 220 to 236 and an 11-Single array from 240.
 	''' </summary>
-	Private Structure ade
+	Private Structure SIRRIT
 #Disable Warning IDE1006 ' Benennungsstile
 		Dim nim As Integer
 		Dim nio As Single
@@ -1588,7 +1588,7 @@ Partial Public Module Import_Sofistik
 	''' <summary>
 	''' Starts with a Single rather than an Integer, followed by 32 abv records from offset 4.
 	''' </summary>
-	Private Structure abw
+	Private Structure PROF2
 #Disable Warning IDE1006 ' Benennungsstile
 		Dim mmz As Single
 		<Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.ByValArray, sizeconst:=32)>
@@ -1603,7 +1603,7 @@ Partial Public Module Import_Sofistik
 	''' Takes 112 bytes: six Integers and two Singles fill offsets 0 to 28. A 3-Single array
 	''' follows at 32, then 17 Integers from 44.
 	''' </summary>
-	Private Structure agh
+	Private Structure SSPRING_NODAL
 #Disable Warning IDE1006 ' Benennungsstile
 		Dim pbk As Integer
 		Dim pbl As Integer
@@ -1725,7 +1725,7 @@ Partial Public Module Import_Sofistik
 	''' Takes 852 bytes: three Integers, then Single arrays of 12, 9 and 189 elements at offsets
 	''' 12, 60 and 96.
 	''' </summary>
-	Private Structure aaz
+	Private Structure SWELLM
 #Disable Warning IDE1006 ' Benennungsstile
 		Dim mgn As Integer
 		Dim mgo As Integer
@@ -1745,7 +1745,7 @@ Partial Public Module Import_Sofistik
 	''' <summary>
 	''' Takes 56 bytes: two Integers, then twelve Singles from offset 8.
 	''' </summary>
-	Private Structure acn
+	Private Structure TOFigure
 #Disable Warning IDE1006 ' Benennungsstile
 		Dim mut As Integer ' class
 		Dim muu As Integer

@@ -910,7 +910,7 @@ Partial Public Module Import_Sofistik
     ''' record size is 8 plus 127 times the marshaled size of agk. Any change to agk is therefore
     ''' multiplied 127 times in this record.
     ''' </summary>
-    Private Structure agl     'sRB_INP      
+    Private Structure sRB_INP     'sRB_INP      
         Public pck As Integer                     'pknvar;     // anzahl der eingegebenen Randbedingungen
         Public pcl As Integer                     'pktypo;     // gesamttyp der eingegebenen randbedingungen (negativ bei unvollstndigen randbedingung)
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=127)>
